@@ -47,7 +47,7 @@ Public Class Cotizador
     End Function
 
     Public Function GetCotizar(NoCotizacion As String, Req As CotizaReq, ByRef resp As String) As List(Of Producto)
-        Dim oProducto As Producto = New Producto With {.ClaveProducto = "1", .av = "Producto de Hogar"}
+        Dim oProducto As Producto = New Producto With {.ClaveProducto = "1", .Producto = "Producto de Hogar"}
         If Req.dsPaquete = "x" Then
             Dim lstCobertura As New List(Of Cobertura)
             lstCobertura.Add(New Cobertura("Remoción de escombros", 0D))
@@ -299,7 +299,7 @@ Public Class Cotizador
             qry.AppendLine("PrimerPago, SubPago, Referencia, TipoPlan, TipoPago, FormaPago,")
             qry.AppendLine("PrePoliza, ValorID, AnioConstruccion, CP, FormaPagoID, MetodoPagoID, Terremoto, Hidrometeorologico)")
             qry.AppendLine("VALUES(")
-            qry.AppendLine("0, '" & llave & "',  14, 'LANVORA', '" & Format(Today, "yyyyMMdd") & "', '" & Format(req.FechaTarifa, "yyyyMMdd") & "', '" & Format(v, "yyyyMMdd") & "', '" & Esc(req.ClaveProducto) & "', '" & Esc(req.av) & "', '" & Esc(user) & "',")
+            qry.AppendLine("0, '" & llave & "',  14, 'LANVORA', '" & Format(Today, "yyyyMMdd") & "', '" & Format(req.FechaTarifa, "yyyyMMdd") & "', '" & Format(v, "yyyyMMdd") & "', '" & Esc(req.ClaveProducto) & "', '" & Esc(req.Producto) & "', '" & Esc(user) & "',")
             qry.AppendLine("'" & req.Paquete.Moneda.ToString & "', " & CStr(req.Primas(0).primaNeta) & ", " & CStr(req.Primas(0).derecho) & ", " & CStr(req.Primas(0).descuento) & ", " & CStr(req.Primas(0).importeRecargo) & ", 0, " & CStr(req.Primas(0).importeImpuesto) & ", " & CStr(req.Primas(0).primaTotal) & ",")
             qry.AppendLine(CStr(req.Primas(0).importePrimerPago) & ", " & CStr(req.Primas(0).importePagoSubsecuente) & ", '" & "" & "', '" & "" & "', '" & "" & "', '" & Esc(req.FormaPago.ToString) & "',")
             qry.AppendLine("'" & Esc(req.Cotizacion) & "', " & CStr(req.ValorID) & ", " & CStr(req.Paquete.AnioConstruccion) & ", '" & Esc(req.Paquete.CodigoPostal) & "', " & CStr(req.Paquete.FormaPagoID) & ", " & CStr(req.Paquete.MetodoPagoID) & ", '" & req.Paquete.AmpararTerremoto & "', '" & req.Paquete.AmpararHidrometeorologico & "')")

@@ -30,31 +30,6 @@ Namespace wsLanvora
         End Sub
         
         ''' <summary>
-        ''' Selects the client endpoint whose name equals endpointConfigurationName. An unknown name
-        ''' throws here, not at the first call.
-        ''' </summary>
-        Public Sub New(ByVal endpointConfigurationName As String)
-            MyBase.New(endpointConfigurationName)
-        End Sub
-        
-        ''' <summary>
-        ''' Binding and behaviors still come from the named config endpoint, and only the address is
-        ''' replaced. The string is parsed as a URI, so a malformed address throws
-        ''' UriFormatException at construction.
-        ''' </summary>
-        Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As String)
-            MyBase.New(endpointConfigurationName, remoteAddress)
-        End Sub
-        
-        ''' <summary>
-        ''' Same as the string overload, but the address arrives already built, so any identity or
-        ''' headers set on the EndpointAddress go with it.
-        ''' </summary>
-        Public Sub New(ByVal endpointConfigurationName As String, ByVal remoteAddress As System.ServiceModel.EndpointAddress)
-            MyBase.New(endpointConfigurationName, remoteAddress)
-        End Sub
-        
-        ''' <summary>
         ''' Reads no configuration, so endpoint behaviors and settings from config do not apply.
         ''' Timeouts, size limits and security all come only from the binding passed in.
         ''' </summary>
