@@ -102,6 +102,7 @@ Public Class Cotizador
 
             oProducto.Cotizacion = ds.Tables(0).Rows(0)("cotizacion").ToString
             oProducto.FormaPago = Req.FormaPagoID.ToString
+            oProducto.Paquete = Req
             oProducto.FechaTarifa = Today
             lstpro.Add(oProducto)
             Return lstpro

@@ -1,17 +1,20 @@
 Public Class CotizadorTests
 
     <Fact>
-    Public Sub RegistraCotizacion_GuardaElProducto()
+    Public Sub RegistraCotizacion_GuardaElProductoCotizado()
         Dim resp As String = ""
-        Dim llave = Cotizador.Instancia.RegistraCotizacion("agente1", Producto(), resp)
+        Dim producto = Cotizado("44100")
+        Dim llave = Cotizador.Instancia.RegistraCotizacion("agente1", producto, resp)
 
         Assert.Equal("", resp)
         Dim fila = FilaDe(llave)
         Assert.Equal("PRODUCTO DE HOGAR", CStr(fila("Producto")))
-        Assert.Equal(4350.5D, CDec(fila("TotalPagar")))
-        Assert.Equal("06700", CStr(fila("CP")))
-        Assert.Equal(New Date(2027, 12, 15), CDate(fila("Fecha_Final")))
-        Assert.NotEqual(llave, Cotizador.Instancia.RegistraCotizacion("agente1", Producto(), resp))
+        Assert.Equal(producto.Cotizacion, CStr(fila("PrePoliza")))
+        Assert.Equal(producto.Primas(0).primaTotal, CDec(fila("TotalPagar")))
+        Assert.Equal("44100", CStr(fila("CP")))
+        Assert.Equal(4, CInt(fila("FormaPagoID")))
+        Assert.Equal(Today.AddYears(1), CDate(fila("Fecha_Final")))
+        Assert.NotEqual(llave, Cotizador.Instancia.RegistraCotizacion("agente1", producto, resp))
     End Sub
 
     <Fact>

@@ -22,6 +22,22 @@ Public Module Entradas
                 .CodColonia = 1, .CodMunicipio = 15, .CodEstado = 9, .Colonia = "Roma Norte", .Municipio = "Cuauhtemoc", .Estado = "Ciudad de Mexico"}}
     End Function
 
+    ''' <summary>A package quoted by the insurer's stand-in, as GetPaquete and GetCotizar give it to the site.</summary>
+    Public Function Cotizado(Optional codigoPostal As String = "06700", Optional paquete As Integer = 1) As Producto
+        Dim resp As String = ""
+        Dim req As New CotizaReq With {.dsPaquete = Cotizador.Instancia.GetPaquete("T", paquete, resp), .CodigoPostal = codigoPostal,
+            .FormaPagoID = FormaPagoID.Trimestral, .MetodoPagoID = MetodoPagoID.Visa, .AnioConstruccion = 2010, .AmpararTerremoto = True, .Tipo = 1}
+        Return Cotizador.Instancia.GetCotizar("T", req, resp)(0)
+    End Function
+
+    ''' <summary>The issue request of a quoted product for the test insured.</summary>
+    Public Function EmisionDe(producto As Producto, Optional asegurado As Cliente = Nothing) As EmiteReq
+        asegurado = If(asegurado, Entradas.Asegurado(noInterior:="4"))
+        asegurado.Direccion.CP = producto.Paquete.CodigoPostal
+        Return New EmiteReq With {.Cotizacion = producto.Cotizacion, .fechaTarifa = producto.FechaTarifa, .Asegurado = asegurado, .Contratante = asegurado,
+            .Cobranza = New Cobranza With {.Titular = "Juan Lopez", .Conducto = MetodoPagoID.Efectivo, .FormaPago = FormaPagoID.Trimestral}}
+    End Function
+
     Public Function FilaDe(noCotizacion As String) As DataRow
         Dim tabla = midryx.generico.Instancia.Selecciona("SELECT * FROM PolizaHogar WHERE NoCotizacion = '" & noCotizacion & "'", "AdmonConnectionString", False)
         Return tabla.Rows(0)

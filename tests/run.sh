@@ -3,4 +3,6 @@
 set -euo pipefail
 RAIZ="$(cd "$(dirname "$0")/.." && pwd)"
 bash "$RAIZ/stubs/db.sh"
-dotnet test "$RAIZ/tests/Lanvora.Tests.vbproj" -nologo
+dotnet build "$RAIZ/tests/Lanvora.Tests.vbproj" -nologo -v q
+bash "$RAIZ/stubs/servicios.sh"
+SSL_CERT_FILE="$RAIZ/stubs/Servicios/run/certificado.pem" dotnet test "$RAIZ/tests/Lanvora.Tests.vbproj" --no-build -nologo
