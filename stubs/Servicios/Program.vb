@@ -37,16 +37,22 @@ Module Program
     End Function
 
     Private Async Function Atiende(ctx As HttpContext) As Task
+        If ctx.Request.Path.Value = "/control/cobro" Then
+            ' Only tests make this request: it sets whether SubmitPayment approves.
+            Pagos.Aprobar = ctx.Request.Query("aprobar") = "true"
+            Return
+        End If
         Dim sobre = Await XDocument.LoadAsync(ctx.Request.Body, LoadOptions.None, ctx.RequestAborted)
         Dim operacion = Soap.Operacion(sobre)
         Dim respuesta As XElement
-        Select Case ctx.Request.Path.Value.ToLowerInvariant()
-            Case "/wshogarflex.svc"
+        Dim ruta = ctx.Request.Path.Value.ToLowerInvariant()
+        Select Case ruta
+            Case "/wshogarflex.svc", "/payment.svc"
                 If Not Soap.CredencialesValidas(sobre) Then
                     Await Soap.Falla(ctx, "Usuario o contraseña inválidos")
                     Return
                 End If
-                respuesta = Aseguradora.Atiende(operacion)
+                respuesta = If(ruta = "/payment.svc", Pagos.Atiende(operacion), Aseguradora.Atiende(operacion))
             Case Else
                 respuesta = Nothing
         End Select
