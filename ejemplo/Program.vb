@@ -14,6 +14,7 @@ Module Program
             Return 2
         End If
         System.Web.HttpContext.Current = New System.Web.HttpContext(AppContext.BaseDirectory)
+        IO.Directory.CreateDirectory(IO.Path.Combine(AppContext.BaseDirectory, "Polizas"))
 
         Dim instancia As Object = If(args(0) = "Interfaze", CObj(Lanvora.Interfaze.Instancia), Lanvora.Cotizador.Instancia)
         Dim metodo As MethodInfo = instancia.GetType().GetMethod(args(1))

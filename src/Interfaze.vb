@@ -247,24 +247,24 @@ Public Class Interfaze
             ' e.g. "12345" gives "P014" + 15 zeros + "12345". Numbers longer than 20 characters
             ' are kept as they are.
             Dim RutaEmisor As String = "P014" & obj.NoPoliza.PadLeft(20, "0"c)
-            Dim RutaDestino As New DirectoryInfo(Ruta & RutaEmisor & "\")
+            Dim RutaDestino As New DirectoryInfo(Ruta & RutaEmisor & "/")
             ' Files are matched by substring in their name. A name with two keywords fills two
             ' slots, and when several files match one keyword, the last one enumerated wins.
             For Each fil As FileInfo In RutaDestino.GetFiles()
                 If fil.Name.Contains("Caratula") Then
-                    Dim C As New wsCRMp.ArchivoClass With {._File = Func.GetFile(Ruta & RutaEmisor & "\" & fil.Name), ._Size = fil.Length, ._Name = fil.Name, ._Tipo = "POLIZA"}
+                    Dim C As New wsCRMp.ArchivoClass With {._File = Func.GetFile(Ruta & RutaEmisor & "/" & fil.Name), ._Size = fil.Length, ._Name = fil.Name, ._Tipo = "POLIZA"}
                     Caratula = C
                 End If
                 If fil.Name.Contains("Recibos") Then
-                    Dim R As New wsCRMp.ArchivoClass With {._File = Func.GetFile(Ruta & RutaEmisor & "\" & fil.Name), ._Size = fil.Length, ._Name = fil.Name, ._Tipo = "RECIBO"}
+                    Dim R As New wsCRMp.ArchivoClass With {._File = Func.GetFile(Ruta & RutaEmisor & "/" & fil.Name), ._Size = fil.Length, ._Name = fil.Name, ._Tipo = "RECIBO"}
                     Recibo = R
                 End If
                 If fil.Name.Contains("Detalle") Then
-                    Dim D As New wsCRMp.ArchivoClass With {._File = Func.GetFile(Ruta & RutaEmisor & "\" & fil.Name), ._Size = fil.Length, ._Name = fil.Name, ._Tipo = "DETALLE"}
+                    Dim D As New wsCRMp.ArchivoClass With {._File = Func.GetFile(Ruta & RutaEmisor & "/" & fil.Name), ._Size = fil.Length, ._Name = fil.Name, ._Tipo = "DETALLE"}
                     Detalle = D
                 End If
                 If fil.Name.Contains("Acuse") Then
-                    Dim A As New wsCRMp.ArchivoClass With {._File = Func.GetFile(Ruta & RutaEmisor & "\" & fil.Name), ._Size = fil.Length, ._Name = fil.Name, ._Tipo = "ACUSE"}
+                    Dim A As New wsCRMp.ArchivoClass With {._File = Func.GetFile(Ruta & RutaEmisor & "/" & fil.Name), ._Size = fil.Length, ._Name = fil.Name, ._Tipo = "ACUSE"}
                     Acuse = A
                 End If
             Next

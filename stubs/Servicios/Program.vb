@@ -53,6 +53,8 @@ Module Program
                     Return
                 End If
                 respuesta = If(ruta = "/payment.svc", Pagos.Atiende(operacion), Aseguradora.Atiende(operacion))
+            Case "/crmot.asmx", "/crmpol.asmx"
+                respuesta = Crm.Atiende(operacion)
             Case Else
                 respuesta = Nothing
         End Select
@@ -60,7 +62,7 @@ Module Program
             ctx.Response.StatusCode = 404
             Return
         End If
-        Await Soap.Responde(ctx, respuesta, True)
+        Await Soap.Responde(ctx, respuesta, Not ruta.EndsWith(".asmx"))
     End Function
 
 End Module
