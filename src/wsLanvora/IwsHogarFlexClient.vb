@@ -23,7 +23,7 @@ Namespace wsLanvora
         ''' <summary>
         ''' Reads the single client endpoint for this contract from the application configuration.
         ''' It throws InvalidOperationException at construction when the config has no endpoint for
-        ''' the contract or has more than one; in that case use the named-endpoint overload.
+        ''' the contract or has more than one.
         ''' </summary>
         Public Sub New()
             MyBase.New
