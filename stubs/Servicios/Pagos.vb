@@ -9,7 +9,6 @@ Public Module Pagos
     Public Class Banco
         Public Property Prefijo As String
         Public Property Banco As Integer
-        Public Property Nombre As String
         Public Property Tipo As String
     End Class
 
