@@ -47,10 +47,13 @@ Public Class CrmTests
 
     <Fact>
     Public Sub RegistrandoCotizacion_RegistraLaCotizacionEnElCrm()
-        Dim llave = PolizaEmitida().Llave
+        Dim resp As String = ""
+        Dim llave = Cotizador.Instancia.RegistraCotizacion("agente1", Cotizado(), resp)
 
-        Assert.Equal("", Interfaze.Instancia.RegistrandoCotizacion(llave, "Juan Lopez"))
-        Assert.Equal(llave, CStr(Respuesta("RegistroCotizacionReq-" & llave).Attribute("NoCotizacion")))
+        Assert.Equal("", Interfaze.Instancia.RegistrandoCotizacion(llave, "Luis Mora"))
+        Dim solicitud = Respuesta("RegistroCotizacionReq-" & llave)
+        Assert.Equal(llave, CStr(solicitud.Attribute("NoCotizacion")))
+        Assert.Equal("Luis Mora", CStr(solicitud.Element("Contacto").Attribute("Nombre")))
         Assert.Equal("true", CStr(Respuesta("RegistroCotizacionResp-" & llave).Attribute("Registrado")))
     End Sub
 
