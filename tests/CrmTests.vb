@@ -72,7 +72,8 @@ Public Class CrmTests
 
     <Fact>
     Public Sub RegistroCotizacion_RechazoYExcepcion()
-        Dim llave = PolizaEmitida().Llave
+        Dim resp As String = ""
+        Dim llave = Cotizador.Instancia.RegistraCotizacion("agente1", Producto(), resp)
         Interfaze.Instancia.RegistrandoCotizacion(llave, "Juan Lopez")
 
         Assert.Equal("Cotizacion " & llave & " ya está registrada", Interfaze.Instancia.RegistrandoCotizacion(llave, "Juan Lopez"))
