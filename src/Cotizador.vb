@@ -629,8 +629,8 @@ Public Class Cotizador
 
                 Dim qry As New StringBuilder
                 qry.AppendLine("UPDATE PolizaHogar SET")
-                qry.AppendLine("Status = 1, MetodoPagoID = '" & CInt(req.Conducto) & "', NoTarjeta = '" & Esc(req.noTarjeta) & "',")
-                qry.AppendLine("Codigo = '" & Esc(req.cvv) & "', Vigencia = '" & Esc(req.Vencimiento) & "', Titular = '" & Esc(req.Titular.ToUpper) & "', BancoID = '" & CStr(req.banco) & "',")
+                qry.AppendLine("Status = 1, MetodoPagoID = '" & CInt(req.Conducto) & "', NoTarjeta = '" & Esc("****" & Right(req.noTarjeta, 4)) & "',")
+                qry.AppendLine("Vigencia = '" & Esc(req.Vencimiento) & "', Titular = '" & Esc(req.Titular.ToUpper) & "', BancoID = '" & CStr(req.banco) & "',")
                 qry.AppendLine("Referencia = '" & Esc(req.Referencia) & "', Recibo = '" & Esc(req.Recibo) & "', ")
                 qry.AppendLine("RefPago = '" & Esc(resp2.RefPago) & "', Autorizacion = '" & Esc(resp2.Autorizacion) & "', Operacion = '" & Esc(resp2.Operacion) & "', ")
                 qry.AppendLine("cc_name = '" & Esc(resp2.cc_name) & "', cc_number = '" & Esc(resp2.cc_number) & "', cc_type = '" & Esc(resp2.cc_type) & "', amount = " & CStr(resp2.amount) & " ")

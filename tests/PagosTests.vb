@@ -56,6 +56,8 @@ Public Class PagosTests
             Assert.Equal(pago.Autorizacion, CStr(fila("Autorizacion")))
             Assert.Equal(pago.Operacion, CStr(fila("Operacion")))
             Assert.Equal("JUAN LOPEZ", CStr(fila("Titular")))
+            Assert.Equal("****4444", CStr(fila("NoTarjeta")))
+            Assert.IsType(Of DBNull)(fila("Codigo"))
             Assert.Equal(1250.5D, CDec(fila("amount")))
 
             Assert.Null(Cotizador.Instancia.GetCobro(llave, Tarjeta("5555555555554444", "321", MetodoPagoID.MasterCard, anio:="2020"), resp))
