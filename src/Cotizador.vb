@@ -387,7 +387,7 @@ Public Class Cotizador
             Generales.pCodigoPostalContratante = Req.Contratante.Direccion.CP
             Generales.pFechaNacimientoContratante = Req.Contratante.FechaNacimiento
             Generales.pNumeroExteriorContratante = Req.Contratante.Direccion.NoExterior
-            Generales.pNumeroInteriorContratante = CInt(Req.Contratante.Direccion.NoInterior)
+            Generales.pNumeroInteriorContratante = CInt(Val(Req.Contratante.Direccion.NoInterior))
             Generales.pCodigoColoniaContratante = Req.Contratante.Direccion.CodColonia
             Generales.pCodigoEstadoContratante = Req.Contratante.Direccion.CodEstado
             Generales.pEmailContratante = Req.Contratante.Email
@@ -415,7 +415,7 @@ Public Class Cotizador
             Generales.pCodigoBanco = CStr(Req.Cobranza.banco)
             Generales.pFechaVencimiento = Req.Cobranza.Vencimiento
             Generales.pNumeroCuenta = ""
-            Generales.pNumeroInterior = CInt(Req.Asegurado.Direccion.NoInterior)
+            Generales.pNumeroInterior = CInt(Val(Req.Asegurado.Direccion.NoInterior))
 
 
             Logs.Instancia.LogXML("EmisionReq-" & NoCotizacion, Req)
@@ -462,7 +462,7 @@ Public Class Cotizador
             Generales.pCodigoPostalContratante = Req.Contratante.Direccion.CP
             Generales.pFechaNacimientoContratante = Req.Contratante.FechaNacimiento
             Generales.pNumeroExteriorContratante = Req.Contratante.Direccion.NoExterior
-            Generales.pNumeroInteriorContratante = CInt(Req.Contratante.Direccion.NoInterior)
+            Generales.pNumeroInteriorContratante = CInt(Val(Req.Contratante.Direccion.NoInterior))
             Generales.pCodigoColoniaContratante = Req.Contratante.Direccion.CodColonia
             Generales.pCodigoEstadoContratante = Req.Contratante.Direccion.CodEstado
             Generales.pEmailContratante = Req.Contratante.Email
@@ -490,7 +490,7 @@ Public Class Cotizador
             Generales.pCodigoBanco = CStr(Req.Cobranza.banco)
             Generales.pFechaVencimiento = Req.Cobranza.Vencimiento
             Generales.pNumeroCuenta = ""
-            Generales.pNumeroInterior = CInt(Req.Asegurado.Direccion.NoInterior)
+            Generales.pNumeroInterior = CInt(Val(Req.Asegurado.Direccion.NoInterior))
 
             Logs.Instancia.LogXML("ValEmisionReq-" & NoCotizacion, Req)
 

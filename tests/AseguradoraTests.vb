@@ -37,6 +37,8 @@ Public Class AseguradoraTests
         Dim resp As String = ""
         Assert.True(Cotizador.Instancia.ValidaEmision("T", EmisionDe(Cotizado()), resp))
         Assert.Equal("", resp)
+        Assert.True(Cotizador.Instancia.ValidaEmision("T", EmisionDe(Cotizado(), Asegurado(noInterior:="4B")), resp))
+        Assert.Equal("", resp)
     End Sub
 
     <Fact>
@@ -45,7 +47,7 @@ Public Class AseguradoraTests
         Dim producto = Cotizado("64000", 2)
         Dim llave = Cotizador.Instancia.RegistraCotizacion("agente1", producto, resp)
 
-        Dim poliza = Cotizador.Instancia.GetEmitir(llave, EmisionDe(producto), resp)
+        Dim poliza = Cotizador.Instancia.GetEmitir(llave, EmisionDe(producto, Asegurado(noInterior:="")), resp)
 
         Dim fila = FilaDe(llave)
         Assert.Equal(poliza.numeroPoliza, CStr(fila("NoPoliza")))
@@ -96,10 +98,6 @@ Public Class AseguradoraTests
         emision.Asegurado.Direccion.CP = "44100"
         Assert.False(Cotizador.Instancia.ValidaEmision("T", emision, resp))
         Assert.Contains("44100", resp)
-
-        resp = ""
-        Assert.False(Cotizador.Instancia.ValidaEmision("T", EmisionDe(Cotizado(), Asegurado(noInterior:="4B")), resp))
-        Assert.Contains("4B", resp)
     End Sub
 
     <Fact>
@@ -113,8 +111,6 @@ Public Class AseguradoraTests
         Assert.Null(Cotizador.Instancia.GetEmitir(otra, EmisionDe(producto), resp))
         Assert.Equal("La cotización ya fue emitida", resp)
         Assert.IsType(Of DBNull)(FilaDe(otra)("NoPoliza"))
-        Assert.Null(Cotizador.Instancia.GetEmitir(otra, EmisionDe(producto, Asegurado(noInterior:="4B")), resp))
-        Assert.Contains("4B", resp)
     End Sub
 
     <Fact>
