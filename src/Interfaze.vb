@@ -102,7 +102,7 @@ Public Class Interfaze
             If sbcValue <> "" Then
                 Respuesta = CStr(Func.OnErrorX(4, 2, 14, Req.NoCotizacion, sbcValue, "", False))
             Else
-                sbcElem = xmlResp.Elements("Registro").FirstOrDefault
+                sbcElem = xmlResp.Root.Elements("Registro").FirstOrDefault
                 Dim Registro As String = sbcElem.Attribute("Registrado")
             End If
 
@@ -212,7 +212,7 @@ Public Class Interfaze
             If sError <> "" Then
                 Respuesta = CStr(Func.OnErrorX(4, 2, 14, req.NoCotizacion, sError, "", False))
             Else
-                eError = xmlResp.Elements("Registro").FirstOrDefault
+                eError = xmlResp.Root.Elements("Registro").FirstOrDefault
                 Dim Registro As String = eError.Attribute("Registrado")
             End If
 

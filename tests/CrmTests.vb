@@ -54,7 +54,7 @@ Public Class CrmTests
         Dim solicitud = Respuesta("RegistroCotizacionReq-" & llave)
         Assert.Equal(llave, CStr(solicitud.Attribute("NoCotizacion")))
         Assert.Equal("Luis Mora", CStr(solicitud.Element("Contacto").Attribute("Nombre")))
-        Assert.Equal("true", CStr(Respuesta("RegistroCotizacionResp-" & llave).Attribute("Registrado")))
+        Assert.Equal("true", CStr(Respuesta("RegistroCotizacionResp-" & llave).Element("Registro").Attribute("Registrado")))
     End Sub
 
     <Fact>
@@ -67,7 +67,7 @@ Public Class CrmTests
 
         Assert.Equal("", Interfaze.Instancia.RegistrandoPoliza(emitida.Llave, "agente1"))
         Assert.Equal(emitida.Poliza, CStr(Respuesta("RegistroPolizaReq-" & emitida.Llave).Attribute("NoPoliza")))
-        Assert.Equal("true", CStr(Respuesta("RegistroPolizaResp-" & emitida.Llave).Attribute("Registrado")))
+        Assert.Equal("true", CStr(Respuesta("RegistroPolizaResp-" & emitida.Llave).Element("Registro").Attribute("Registrado")))
     End Sub
 
     <Fact>

@@ -18,7 +18,7 @@ Public Module Crm
     End Function
 
     Private Function Registro(motivo As String) As String
-        Return New XElement("Registro", New XAttribute("Registrado", motivo = ""), New XElement("Error", motivo)).ToString()
+        Return New XElement("Respuesta", New XElement("Error", motivo), New XElement("Registro", New XAttribute("Registrado", motivo = ""))).ToString()
     End Function
 
     ''' <summary>Registers a quote or policy document; returns why it was refused, or "".</summary>
