@@ -42,6 +42,7 @@ Public Class Interfaze
         Dim _Tabla As New DataTable
 
         _Tabla = midryx.generico.Instancia.Selecciona(sbSQL.ToString, "AdmonConnectionString", False)
+        If _Tabla.Rows.Count = 0 Then Return "Err: No existe la cotización " & CotizacionID
         ' The conversions run only when the query is enumerated at datos(0). A DBNull in
         ' TotalPagar makes CDec throw there, outside any Try.
         Dim datos = From datos2 In _Tabla
@@ -141,6 +142,7 @@ Public Class Interfaze
         Dim _Tabla As New DataTable
 
         _Tabla = midryx.generico.Instancia.Selecciona(sbSQL.ToString, "AdmonConnectionString", False)
+        If _Tabla.Rows.Count = 0 Then Return "Err: No existe la cotización " & CotizacionID
         Dim Asegurados = From datos3 In _Tabla
                              Select New obj.Cliente With {
                              .ApMaterno = datos3.Item("ApellidoM"),

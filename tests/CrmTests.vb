@@ -79,6 +79,7 @@ Public Class CrmTests
         Assert.Equal("Cotizacion " & llave & " ya está registrada", Interfaze.Instancia.RegistrandoCotizacion(llave, "Juan Lopez"))
         Dim desconocida As New CotizacionReg With {.NoCotizacion = "NOEXISTE", .Contacto = New Contacto}
         Assert.StartsWith("Err: ", Interfaze.Instancia.RegistroCotizacion(desconocida))
+        Assert.Equal("Err: No existe la cotización NOEXISTE", Interfaze.Instancia.RegistrandoCotizacion("NOEXISTE", "Juan Lopez"))
     End Sub
 
     <Fact>
@@ -90,6 +91,7 @@ Public Class CrmTests
         Assert.Equal("La póliza no tiene número", Interfaze.Instancia.RegistroPoliza(sinNumero))
         sinNumero.NoCotizacion = "NOEXISTE"
         Assert.StartsWith("Err: ", Interfaze.Instancia.RegistroPoliza(sinNumero))
+        Assert.Equal("Err: No existe la cotización NOEXISTE", Interfaze.Instancia.RegistrandoPoliza("NOEXISTE", "agente1"))
     End Sub
 
     <Fact>
