@@ -696,6 +696,8 @@ Public Class Cotizador
                 str.Write(bytes, 0, bytes.Length)
                 str.Close()
             Catch ex As Exception
+                resp = ex.Message
+                Return ""
             End Try
             Return Path
         Catch ex As Exception
@@ -722,7 +724,8 @@ Public Class Cotizador
             mailMessage.Attachments.Add(New Attachment(GetUrlPDFPoliza(pol.ReciboNombre, pol.Recibo, resp)))
             mailMessage.Attachments.Add(New Attachment(GetUrlPDFPoliza(pol.AvisoCobroNombre, pol.AvisoCobro, resp)))
             mailMessage.Attachments.Add(New Attachment(GetUrlPDFPoliza(pol.CondicionesGeneralesNombre, pol.CondicionesGenerales, resp)))
-        Catch
+        Catch ex As Exception
+            If resp = "" Then resp = ex.Message
         End Try
         mailMessage.IsBodyHtml = True
         mailMessage.Priority = MailPriority.Normal
