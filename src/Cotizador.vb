@@ -29,7 +29,6 @@ Public Class Cotizador
             Return "x"
         End If
         Dim Servicio As New wsLanvora.IwsHogarFlexClient(Bindings(), EndPoint(cfig.url))
-        Dim json As String = ""
 
         Servicio.ClientCredentials.UserName.UserName = cfig.Usuario
         Servicio.ClientCredentials.UserName.Password = cfig.Password
@@ -65,7 +64,6 @@ Public Class Cotizador
             Return lstPro
         End If
         Dim Servicio As New wsLanvora.IwsHogarFlexClient(Bindings(), EndPoint(cfig.url))
-        Dim json As String = ""
 
         Servicio.ClientCredentials.UserName.UserName = cfig.Usuario
         Servicio.ClientCredentials.UserName.Password = cfig.Password
@@ -122,28 +120,28 @@ Public Class Cotizador
         Dim lstCober As New List(Of Cobertura)
         Dim temp As New List(Of Table)
 
-        Dim nue As Decimal = 0
+        Dim suma As Decimal = 0
         If Tipo <> 3 Then 'Contenidos
             temp = _Table.FindAll(Function(p) p.seccionID = 1 And p.coberturaID = 61)
 
             For i As Integer = 0 To temp.Count - 1
-                nue += temp(i).cobSumaAsegurada
+                suma += temp(i).cobSumaAsegurada
             Next
-            If nue <> 0 Then
-                lstCober.Add(New Cobertura("Incendio Edificio", nue))
+            If suma <> 0 Then
+                lstCober.Add(New Cobertura("Incendio Edificio", suma))
             End If
-            nue = 0
+            suma = 0
         End If
         If Tipo <> 2 Then 'Estructura
             temp = _Table.FindAll(Function(p) p.seccionID = 2 And p.coberturaID = 68)
             For i As Integer = 0 To temp.Count - 1
-                nue += temp(i).cobSumaAsegurada
+                suma += temp(i).cobSumaAsegurada
             Next
 
-            If nue <> 0 Then
-                lstCober.Add(New Cobertura("Incendio Contenidos", nue))
+            If suma <> 0 Then
+                lstCober.Add(New Cobertura("Incendio Contenidos", suma))
             End If
-            nue = 0
+            suma = 0
         End If
         If Terre Then
             lstCober.Add(New Cobertura("Ampara Terremoto y Riesgos hidrometeorologicos", 0D))
@@ -151,36 +149,36 @@ Public Class Cotizador
         'remoccion
         temp = _Table.FindAll(Function(p) p.seccionID = 3 And p.coberturaID = 45)
         For i As Integer = 0 To temp.Count - 1
-            nue += temp(i).cobSumaAsegurada
+            suma += temp(i).cobSumaAsegurada
         Next
-        If nue <> 0 Then
-            lstCober.Add(New Cobertura("Remoción de escombros", nue))
+        If suma <> 0 Then
+            lstCober.Add(New Cobertura("Remoción de escombros", suma))
         End If
-        nue = 0
+        suma = 0
         'remoccion
 
         'gastos
         temp = _Table.FindAll(Function(p) p.seccionID = 4 And p.coberturaID = 53)
         For i As Integer = 0 To temp.Count - 1
-            nue += temp(i).cobSumaAsegurada
+            suma += temp(i).cobSumaAsegurada
         Next
-        If nue <> 0 Then
-            lstCober.Add(New Cobertura("Gastos extraordinarios", nue))
+        If suma <> 0 Then
+            lstCober.Add(New Cobertura("Gastos extraordinarios", suma))
         End If
-        nue = 0
+        suma = 0
         'gastos
 
         'Pérdida de rentas
         If Tipo = 2 Then
             temp = _Table.FindAll(Function(p) p.seccionID = 5 And p.coberturaID = 841)
             For i As Integer = 0 To temp.Count - 1
-                nue += temp(i).cobSumaAsegurada
+                suma += temp(i).cobSumaAsegurada
             Next
 
-            If nue <> 0 Then
-                lstCober.Add(New Cobertura("Pérdida de rentas", nue))
+            If suma <> 0 Then
+                lstCober.Add(New Cobertura("Pérdida de rentas", suma))
             End If
-            nue = 0
+            suma = 0
         End If
         'Pérdida de rentas
 
@@ -188,34 +186,34 @@ Public Class Cotizador
         temp = _Table.FindAll(Function(p) p.seccionID = 6 And p.coberturaID = 186)
         For i As Integer = 0 To temp.Count - 1
 
-            nue += temp(i).cobSumaAsegurada
+            suma += temp(i).cobSumaAsegurada
         Next
-        If nue <> 0 Then
-            lstCober.Add(New Cobertura("Responsabilidad civil privada y familiar", nue))
+        If suma <> 0 Then
+            lstCober.Add(New Cobertura("Responsabilidad civil privada y familiar", suma))
         End If
-        nue = 0
+        suma = 0
         'Responsabilidad civil
 
         'Cristales
         temp = _Table.FindAll(Function(p) p.seccionID = 7)
         For i As Integer = 0 To temp.Count - 1
-            nue += temp(i).cobSumaAsegurada
+            suma += temp(i).cobSumaAsegurada
         Next
-        If nue <> 0 Then
-            lstCober.Add(New Cobertura("Cristales", nue))
+        If suma <> 0 Then
+            lstCober.Add(New Cobertura("Cristales", suma))
         End If
-        nue = 0
+        suma = 0
         'Cristales
         If Tipo <> 2 Then
             'equipo
             temp = _Table.FindAll(Function(p) p.seccionID = 8)
             For i As Integer = 0 To temp.Count - 1
-                nue += temp(i).cobSumaAsegurada
+                suma += temp(i).cobSumaAsegurada
             Next
-            If nue <> 0 Then
-                lstCober.Add(New Cobertura("Equipo electrónico y/o electrodoméstico ", nue))
+            If suma <> 0 Then
+                lstCober.Add(New Cobertura("Equipo electrónico y/o electrodoméstico ", suma))
             End If
-            nue = 0
+            suma = 0
         End If
 
         'equipo
@@ -223,13 +221,13 @@ Public Class Cotizador
             'Articulos 
             temp = _Table.FindAll(Function(p) p.seccionID = 9 And p.coberturaID = 173)
             For i As Integer = 0 To temp.Count - 1
-                nue += temp(i).cobSumaAsegurada
+                suma += temp(i).cobSumaAsegurada
             Next
 
-            If nue <> 0 Then
-                lstCober.Add(New Cobertura("Robo menaje de casa y articulos valiosos", nue))
+            If suma <> 0 Then
+                lstCober.Add(New Cobertura("Robo menaje de casa y articulos valiosos", suma))
             End If
-            nue = 0
+            suma = 0
         End If
         'Articulos 
 
@@ -237,12 +235,12 @@ Public Class Cotizador
             'Articulos 
             temp = _Table.FindAll(Function(p) p.seccionID = 9 And p.coberturaID = 836)
             For i As Integer = 0 To temp.Count - 1
-                nue += temp(i).cobSumaAsegurada
+                suma += temp(i).cobSumaAsegurada
             Next
-            If nue <> 0 Then
-                lstCober.Add(New Cobertura("Articulos en transito", nue))
+            If suma <> 0 Then
+                lstCober.Add(New Cobertura("Articulos en transito", suma))
             End If
-            nue = 0
+            suma = 0
         End If
         'Articulos 
 
@@ -250,13 +248,13 @@ Public Class Cotizador
             'Articulos 
             temp = _Table.FindAll(Function(p) p.seccionID = 9 And p.coberturaID = 838)
             For i As Integer = 0 To temp.Count - 1
-                nue += temp(i).cobSumaAsegurada
+                suma += temp(i).cobSumaAsegurada
             Next
-            If nue <> 0 Then
-                lstCober.Add(New Cobertura("Dinero y valores", nue))
+            If suma <> 0 Then
+                lstCober.Add(New Cobertura("Dinero y valores", suma))
             End If
 
-            nue = 0
+            suma = 0
         End If
 
         If Tipo <> 2 Then
@@ -269,7 +267,6 @@ Public Class Cotizador
 
     Public Function GetImprimir(NoCotizacion As String, Cot As Integer, mon As Moneda, ByRef resp As String) As String
         Dim Servicio As New wsLanvora.IwsHogarFlexClient(Bindings(), EndPoint(cfig.url))
-        Dim json As String = ""
 
         Servicio.ClientCredentials.UserName.UserName = cfig.Usuario
         Servicio.ClientCredentials.UserName.Password = cfig.Password
@@ -290,7 +287,7 @@ Public Class Cotizador
 
     Public Function RegistraCotizacion(ByVal user As String, req As Producto, ByRef resp As String) As String
         Dim llave As String = Func.CodSecCNum("Hogar")
-        Dim v As DateTime = req.FechaTarifa.AddYears(1)
+        Dim fechaFinal As DateTime = req.FechaTarifa.AddYears(1)
         Try
             Logs.Instancia.Log("CotizaReq" & llave, req.ToString)
             Dim qry As New StringBuilder
@@ -300,7 +297,7 @@ Public Class Cotizador
             qry.AppendLine("PrimerPago, SubPago, Referencia, TipoPlan, TipoPago, FormaPago,")
             qry.AppendLine("PrePoliza, ValorID, AnioConstruccion, CP, FormaPagoID, MetodoPagoID, Terremoto, Hidrometeorologico)")
             qry.AppendLine("VALUES(")
-            qry.AppendLine("0, '" & llave & "',  14, 'LANVORA', '" & Format(Today, "yyyyMMdd") & "', '" & Format(req.FechaTarifa, "yyyyMMdd") & "', '" & Format(v, "yyyyMMdd") & "', '" & Esc(req.ClaveProducto) & "', '" & Esc(req.Producto) & "', '" & Esc(user) & "',")
+            qry.AppendLine("0, '" & llave & "',  14, 'LANVORA', '" & Format(Today, "yyyyMMdd") & "', '" & Format(req.FechaTarifa, "yyyyMMdd") & "', '" & Format(fechaFinal, "yyyyMMdd") & "', '" & Esc(req.ClaveProducto) & "', '" & Esc(req.Producto) & "', '" & Esc(user) & "',")
             qry.AppendLine("'" & req.Paquete.Moneda.ToString & "', " & CStr(req.Primas(0).primaNeta) & ", " & CStr(req.Primas(0).derecho) & ", " & CStr(req.Primas(0).descuento) & ", " & CStr(req.Primas(0).importeRecargo) & ", 0, " & CStr(req.Primas(0).importeImpuesto) & ", " & CStr(req.Primas(0).primaTotal) & ",")
             qry.AppendLine(CStr(req.Primas(0).importePrimerPago) & ", " & CStr(req.Primas(0).importePagoSubsecuente) & ", '" & "" & "', '" & "" & "', '" & "" & "', '" & Esc(req.FormaPago.ToString) & "',")
             qry.AppendLine("'" & Esc(req.Cotizacion) & "', " & CStr(req.ValorID) & ", " & CStr(req.Paquete.AnioConstruccion) & ", '" & Esc(req.Paquete.CodigoPostal) & "', " & CStr(req.Paquete.FormaPagoID) & ", " & CStr(req.Paquete.MetodoPagoID) & ", '" & req.Paquete.AmpararTerremoto & "', '" & req.Paquete.AmpararHidrometeorologico & "')")
@@ -341,7 +338,6 @@ Public Class Cotizador
 
     Public Function GetCP(CodPostal As String, ByRef resp As String) As List(Of CP)
         Dim Servicio As New wsLanvora.IwsHogarFlexClient(Bindings(), EndPoint(cfig.url))
-        Dim json As String = ""
 
         Servicio.ClientCredentials.UserName.UserName = cfig.Usuario
         Servicio.ClientCredentials.UserName.Password = cfig.Password
@@ -373,7 +369,6 @@ Public Class Cotizador
 
     Public Function GetEmitir(NoCotizacion As String, Req As EmiteReq, ByRef resp As String) As SetPoliza
         Dim Servicio As New wsLanvora.IwsHogarFlexClient(Bindings(), EndPoint(cfig.url))
-        Dim json As String = ""
 
         Servicio.ClientCredentials.UserName.UserName = cfig.Usuario
         Servicio.ClientCredentials.UserName.Password = cfig.Password
@@ -430,16 +425,16 @@ Public Class Cotizador
                 resp = ds.Tables(0).Rows(0)("errTdc").ToString
                 Return Nothing
             End If
-            Dim reso As New SetPoliza With {.numeroPoliza = ds.Tables(0).Rows(0)("numeroPoliza").ToString, .Clave = ds.Tables(0).Rows(0)("Clave").ToString, .RutaPolizasZip = ds.Tables(0).Rows(0)("RutaPolizasZip").ToString}
+            Dim poliza As New SetPoliza With {.numeroPoliza = ds.Tables(0).Rows(0)("numeroPoliza").ToString, .Clave = ds.Tables(0).Rows(0)("Clave").ToString, .RutaPolizasZip = ds.Tables(0).Rows(0)("RutaPolizasZip").ToString}
             Dim qry As New StringBuilder
             qry.AppendLine("UPDATE PolizaHogar SET")
-            qry.AppendLine("NoPoliza = '" & Esc(reso.numeroPoliza) & "', Status = 2,")
-            qry.AppendLine("Clave = '" & Esc(reso.Clave) & "', UrlPDF = '" & Esc(reso.RutaPolizasZip) & "' ")
+            qry.AppendLine("NoPoliza = '" & Esc(poliza.numeroPoliza) & "', Status = 2,")
+            qry.AppendLine("Clave = '" & Esc(poliza.Clave) & "', UrlPDF = '" & Esc(poliza.RutaPolizasZip) & "' ")
             qry.AppendLine("WHERE (NoCotizacion = '" & Esc(NoCotizacion) & "')")
 
 
             generico.Instancia.Actualiza(qry.ToString, "AdmonConnectionString", False)
-            Return reso
+            Return poliza
         Catch ex As Exception
             resp = ex.Message
             Logs.Instancia.Log("EmisionErr-" & NoCotizacion, resp)
@@ -448,7 +443,6 @@ Public Class Cotizador
     End Function
     Public Function ValidaEmision(NoCotizacion As String, Req As EmiteReq, ByRef resp As String) As Boolean
         Dim Servicio As New wsLanvora.IwsHogarFlexClient(Bindings(), EndPoint(cfig.url))
-        Dim json As String = ""
 
         Servicio.ClientCredentials.UserName.UserName = cfig.Usuario
         Servicio.ClientCredentials.UserName.Password = cfig.Password
@@ -516,7 +510,6 @@ Public Class Cotizador
     End Function
     Public Function ValidaCobro1(NoCotizacion As String, tarjeta As String, ByRef resp As String) As Boolean
         Dim Servicio As New wsPay.PaymentClient(Bindings(), EndPoint(cfig.urlPay))
-        Dim json As String = ""
 
         Servicio.ClientCredentials.UserName.UserName = cfig.Usuario
         Servicio.ClientCredentials.UserName.Password = cfig.Password
@@ -546,7 +539,6 @@ Public Class Cotizador
     End Function
     Public Function ValidaCobro(NoCotizacion As String, req As Cobranza, ByRef resp As String) As Boolean
         Dim Servicio As New wsPay.PaymentClient(Bindings(), EndPoint(cfig.urlPay))
-        Dim json As String = ""
 
         Servicio.ClientCredentials.UserName.UserName = cfig.Usuario
         Servicio.ClientCredentials.UserName.Password = cfig.Password
@@ -574,7 +566,6 @@ Public Class Cotizador
     End Function
     Public Function ValidaCargos(NoCotizacion As String, tarjeta As String, ByRef resp As String) As Boolean
         Dim Servicio As New wsPay.PaymentClient(Bindings(), EndPoint(cfig.urlPay))
-        Dim json As String = ""
 
         Servicio.ClientCredentials.UserName.UserName = cfig.Usuario
         Servicio.ClientCredentials.UserName.Password = cfig.Password
@@ -601,7 +592,6 @@ Public Class Cotizador
     End Function
     Public Function GetCobro(NoCotizacion As String, req As Cobranza, ByRef resp As String) As Pago
         Dim Servicio As New wsPay.PaymentClient(Bindings(), EndPoint(cfig.urlPay))
-        Dim json As String = ""
 
         Servicio.ClientCredentials.UserName.UserName = cfig.Usuario
         Servicio.ClientCredentials.UserName.Password = cfig.Password
@@ -613,18 +603,7 @@ Public Class Cotizador
             Dim res As wsPay.PaymentResultEntity = Servicio.SubmitPayment(Payment)
             Logs.Instancia.LogXML("CobroRes-" & NoCotizacion, res)
             If res.result.ResultType = 1 Then
-                Dim codigo As Integer = res.cod_forma_pago
-                Dim voucher As String = res.result.Voucher
-                Dim ID As String = res.result.ID
-                Dim nombre As String = res.result.Name
-                Dim descripcion As String = res.result.Description
-                Dim tipo As Integer = res.result.ResultType
-
-                Dim v As String = res.santanderPaymentResult.friendly_response
-                Dim fecha As String = res.santanderPaymentResult.date
-                Dim hora As String = res.santanderPaymentResult.time
-                Dim apr As Boolean = res.santanderPaymentResult.approved
-                Dim resp2 As New Pago With {.amount = CDec(res.santanderPaymentResult.amount), .Autorizacion = res.santanderPaymentResult.auth, .Operacion = res.santanderPaymentResult.foliocpagos, .RefPago = res.santanderPaymentResult.reference, .cc_name = res.santanderPaymentResult.cc_name, .cc_number = res.santanderPaymentResult.cc_number, .cc_type = res.santanderPaymentResult.cc_type}
+                Dim cobro As New Pago With {.amount = CDec(res.santanderPaymentResult.amount), .Autorizacion = res.santanderPaymentResult.auth, .Operacion = res.santanderPaymentResult.foliocpagos, .RefPago = res.santanderPaymentResult.reference, .cc_name = res.santanderPaymentResult.cc_name, .cc_number = res.santanderPaymentResult.cc_number, .cc_type = res.santanderPaymentResult.cc_type}
 
 
                 Dim qry As New StringBuilder
@@ -632,13 +611,13 @@ Public Class Cotizador
                 qry.AppendLine("Status = 1, MetodoPagoID = '" & CInt(req.Conducto) & "', NoTarjeta = '" & Esc("****" & Right(req.noTarjeta, 4)) & "',")
                 qry.AppendLine("Vigencia = '" & Esc(req.Vencimiento) & "', Titular = '" & Esc(req.Titular.ToUpper) & "', BancoID = '" & CStr(req.banco) & "',")
                 qry.AppendLine("Referencia = '" & Esc(req.Referencia) & "', Recibo = '" & Esc(req.Recibo) & "', ")
-                qry.AppendLine("RefPago = '" & Esc(resp2.RefPago) & "', Autorizacion = '" & Esc(resp2.Autorizacion) & "', Operacion = '" & Esc(resp2.Operacion) & "', ")
-                qry.AppendLine("cc_name = '" & Esc(resp2.cc_name) & "', cc_number = '" & Esc(resp2.cc_number) & "', cc_type = '" & Esc(resp2.cc_type) & "', amount = " & CStr(resp2.amount) & " ")
+                qry.AppendLine("RefPago = '" & Esc(cobro.RefPago) & "', Autorizacion = '" & Esc(cobro.Autorizacion) & "', Operacion = '" & Esc(cobro.Operacion) & "', ")
+                qry.AppendLine("cc_name = '" & Esc(cobro.cc_name) & "', cc_number = '" & Esc(cobro.cc_number) & "', cc_type = '" & Esc(cobro.cc_type) & "', amount = " & CStr(cobro.amount) & " ")
                 qry.AppendLine("WHERE (NoCotizacion = '" & Esc(NoCotizacion) & "')")
 
 
                 generico.Instancia.Actualiza(qry.ToString, "AdmonConnectionString", False)
-                Return resp2
+                Return cobro
             Else
                 resp = res.result.Description
                 Return Nothing
@@ -654,7 +633,6 @@ Public Class Cotizador
 
     Public Function GetReferencia(NoCotizacion As String, Cotizacion As Integer, ByRef resp As String) As ReferenciaPago
         Dim Servicio As New wsLanvora.IwsHogarFlexClient(Bindings(), EndPoint(cfig.url))
-        Dim json As String = ""
 
         Servicio.ClientCredentials.UserName.UserName = cfig.Usuario
         Servicio.ClientCredentials.UserName.Password = cfig.Password
@@ -672,9 +650,9 @@ Public Class Cotizador
                 resp = ds.Tables(0).Rows(0)("referencia").ToString
                 Return Nothing
             End If
-            Dim resp2 As New ReferenciaPago With {.referencia = ds.Tables(0).Rows(0)("referencia").ToString, .importe = CDec(ds.Tables(0).Rows(0)("importe").ToString), .numeroRecibo = ds.Tables(0).Rows(0)("numeroRecibo").ToString}
+            Dim referencia As New ReferenciaPago With {.referencia = ds.Tables(0).Rows(0)("referencia").ToString, .importe = CDec(ds.Tables(0).Rows(0)("importe").ToString), .numeroRecibo = ds.Tables(0).Rows(0)("numeroRecibo").ToString}
 
-            Return resp2
+            Return referencia
         Catch ex As Exception
             resp = ex.Message
             Logs.Instancia.Log("ReferenciaErr-" & NoCotizacion, resp)
@@ -688,13 +666,13 @@ Public Class Cotizador
 
     Public Function GetUrlPDFPoliza(FileName As String, DocumentBody As String, ByRef resp As String) As String
         Try
-            Dim str As System.IO.FileStream = Nothing
+            Dim archivo As System.IO.FileStream = Nothing
             Dim bytes As Byte() = Convert.FromBase64String(DocumentBody)
             Dim Path As String = System.Web.HttpContext.Current.Server.MapPath("Polizas\" & FileName)
             Try
-                str = New System.IO.FileStream(Path, System.IO.FileMode.Create)
-                str.Write(bytes, 0, bytes.Length)
-                str.Close()
+                archivo = New System.IO.FileStream(Path, System.IO.FileMode.Create)
+                archivo.Write(bytes, 0, bytes.Length)
+                archivo.Close()
             Catch ex As Exception
                 resp = ex.Message
                 Return ""
@@ -766,8 +744,7 @@ Public Class Cotizador
 
     Public Function EndPoint(ByVal iUrl As String) As EndpointAddress
         ' Get the correct endpoint
-        Dim _endPoint As EndpointAddress = New EndpointAddress(New Uri(iUrl), New System.ServiceModel.Channels.AddressHeader() {})
-        Return _endPoint
+        Return New EndpointAddress(New Uri(iUrl), New System.ServiceModel.Channels.AddressHeader() {})
     End Function
 
     Public Function convertToDataSet(toDataSet As String) As System.Data.DataSet
