@@ -414,7 +414,7 @@ Public Class Cotizador
 
 
             Logs.Instancia.LogXML("EmisionReq-" & NoCotizacion, Req)
-            Dim res As String = Servicio.wsEmitirPolizaAgenteArt140(Req.Cotizacion, Req.Asegurado.Nombre, Req.Asegurado.ApPaterno, Req.Asegurado.ApMaterno, Req.Asegurado.FechaNacimiento, Req.Asegurado.Direccion.Calle, Req.Asegurado.Direccion.NoExterior, cfig.Usuario, Req.Cobranza.FormaPago, Req.Cobranza.Conducto, Req.Asegurado.Direccion.CP, Req.fechaTarifa, Generales, 9, 1, "", 1, "", "70", "", "", "70", 1, "", 1, 1, 1, 1, 1, 1, 1, False)
+            Dim res As String = Servicio.wsEmitirPolizaAgenteArt140(Req.Cotizacion, Req.Asegurado.Nombre, Req.Asegurado.ApPaterno, Req.Asegurado.ApMaterno, Req.Asegurado.FechaNacimiento, Req.Asegurado.Direccion.Calle, Req.Asegurado.Direccion.NoExterior, cfig.Usuario, Req.Cobranza.FormaPago, Req.Cobranza.Conducto, Req.Asegurado.Direccion.CP, Req.fechaTarifa, Generales, Pais, Nacionalidad, "", tpoIdentificacion, "", Ramo, "", "", Ramo, tpoCompania, "", 1, 1, 1, 1, 1, 1, 1, False)
             Logs.Instancia.Log("EmisionRes-" & NoCotizacion, res)
             Dim ds As DataSet = convertToDataSet(res)
             If ds.Tables.Count = 0 Then
@@ -488,7 +488,7 @@ Public Class Cotizador
 
             Logs.Instancia.LogXML("ValEmisionReq-" & NoCotizacion, Req)
 
-            Dim res As String = Servicio.wsValidarPolizaAgenteArt140(Req.Cotizacion, Req.Asegurado.Nombre, Req.Asegurado.ApPaterno, Req.Asegurado.ApMaterno, Req.Asegurado.FechaNacimiento, Req.Asegurado.Direccion.Calle, Req.Asegurado.Direccion.NoExterior, cfig.Usuario, Req.Cobranza.FormaPago, Req.Cobranza.Conducto, Req.Asegurado.Direccion.CP, Req.fechaTarifa, Generales, 9, 1, "", 1, "", "70", "", "", "70", 1, "", 1, 1, 1, 1, 1, 1, 1)
+            Dim res As String = Servicio.wsValidarPolizaAgenteArt140(Req.Cotizacion, Req.Asegurado.Nombre, Req.Asegurado.ApPaterno, Req.Asegurado.ApMaterno, Req.Asegurado.FechaNacimiento, Req.Asegurado.Direccion.Calle, Req.Asegurado.Direccion.NoExterior, cfig.Usuario, Req.Cobranza.FormaPago, Req.Cobranza.Conducto, Req.Asegurado.Direccion.CP, Req.fechaTarifa, Generales, Pais, Nacionalidad, "", tpoIdentificacion, "", Ramo, "", "", Ramo, tpoCompania, "", 1, 1, 1, 1, 1, 1, 1)
             Logs.Instancia.Log("ValEmisionRes-" & NoCotizacion, res)
             Dim ds As DataSet = convertToDataSet(res)
             If ds.Tables.Count = 0 Then
@@ -735,8 +735,8 @@ Public Class Cotizador
         Dim _binding As New BasicHttpBinding
         _binding.Name = "BasicHttpBinding_IwsHogarFlex"
         _binding.SendTimeout = _time
-        _binding.MaxBufferPoolSize = 2147483647
-        _binding.MaxReceivedMessageSize = 2147483647
+        _binding.MaxBufferPoolSize = Integer.MaxValue
+        _binding.MaxReceivedMessageSize = Integer.MaxValue
         _binding.Security.Mode = BasicHttpSecurityMode.TransportWithMessageCredential
         Return _binding
 
