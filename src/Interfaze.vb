@@ -39,23 +39,21 @@ Public Class Interfaze
         ' Single quotes are doubled so the quote number stays inside the SQL literal.
         sbSQL.AppendLine("Where (NoCotizacion = '" & Replace(CotizacionID, "'", "''") & "')")
 
-        Dim _Tabla As New DataTable
-
-        _Tabla = midryx.generico.Instancia.Selecciona(sbSQL.ToString, "AdmonConnectionString", False)
+        Dim _Tabla As DataTable = midryx.generico.Instancia.Selecciona(sbSQL.ToString, "AdmonConnectionString", False)
         If _Tabla.Rows.Count = 0 Then Return "Err: No existe la cotización " & CotizacionID
         ' The conversions run only when the query is enumerated at datos(0). A DBNull in
         ' TotalPagar makes CDec throw there, outside any Try.
-        Dim datos = From datos2 In _Tabla
+        Dim datos = From fila In _Tabla
                Select New obj.CotizacionReg With {.NoCotizacion = CotizacionID,
-                                                  .CodPostal = datos2.Item("CP"),
-                                                  .User = datos2.Item("App"),
-                                                  .FechaInicio = datos2.Item("Fecha_Inicial"),
-                                                  .Prima = CDec(datos2.Item("TotalPagar")),
+                                                  .CodPostal = fila.Item("CP"),
+                                                  .User = fila.Item("App"),
+                                                  .FechaInicio = fila.Item("Fecha_Inicial"),
+                                                  .Prima = CDec(fila.Item("TotalPagar")),
                                                   .Contacto = New obj.Contacto With {.Nombre = User,
-                                                                                     .Correo = datos2.Item("Correo"),
+                                                                                     .Correo = fila.Item("Correo"),
                                                                                      .Edad = "0",
-                                                                                     .Genero = CStr(datos2.Item("Sexo")),
-                                                                                     .Telefono = CStr(datos2.Item("Telefono"))
+                                                                                     .Genero = fila.Item("Sexo"),
+                                                                                     .Telefono = fila.Item("Telefono")
                                                                                     }
                                                  }
         ' Only the first row is used, and any other rows for the same quote are ignored.
@@ -73,38 +71,38 @@ Public Class Interfaze
         Dim Respuesta As String = ""
         Try
 
-            Dim sbc As New ObjCrm
+            Dim crm As New ObjCrm
 
-            Dim sbRequest As XElement = sbc.RegistroCotizacion(Req)
+            Dim xreq As XElement = crm.RegistroCotizacion(Req)
 
             ' The file name depends only on the quote number, so registering the same quote again
             ' overwrites the earlier request file.
-            sbRequest.Save(Func._FileTar & "RegistroCotizacionReq-" & Req.NoCotizacion & ".xml")
+            xreq.Save(Func._FileTar & "RegistroCotizacionReq-" & Req.NoCotizacion & ".xml")
             ' Writing the request to disk and reading it back means the call sends exactly the
             ' saved text, and the file remains as a record even if the call fails.
-            sbRequest = XElement.Load(Func._FileTar & "RegistroCotizacionReq-" & Req.NoCotizacion & ".xml", LoadOptions.None)
+            xreq = XElement.Load(Func._FileTar & "RegistroCotizacionReq-" & Req.NoCotizacion & ".xml", LoadOptions.None)
 
             ' The Inicio and Fin entries bracket the remote call so its start and end are both
             ' logged.
             Func.OnErrorX(6, 5, 14, Req.NoCotizacion, "Inicio", "", True)
 
-            Dim st As String = cli.RegCotizacion(Req.User, Req.NoCotizacion, Func.EliminarSaltosLinea(sbRequest.ToString, " "), Nothing)
+            Dim st As String = cli.RegCotizacion(Req.User, Req.NoCotizacion, Func.EliminarSaltosLinea(xreq.ToString, " "), Nothing)
 
             Func.OnErrorX(6, 5, 14, Req.NoCotizacion, "Fin", "", True)
 
             Dim xmlResp As XDocument = XDocument.Parse(st)
             xmlResp.Save(Func._FileTar & "RegistroCotizacionResp-" & Req.NoCotizacion & ".xml")
 
-            Dim sbcElem As XElement = xmlResp.Root.Elements("Error").FirstOrDefault
-            Dim sbcValue As String = sbcElem.Value.ToString()
+            Dim eError As XElement = xmlResp.Root.Elements("Error").FirstOrDefault
+            Dim sError As String = eError.Value.ToString()
 
             ' A non-empty Error element means the service refused the quote. Its text is logged
             ' and returned without the "Err: " prefix. On success Respuesta stays "".
-            If sbcValue <> "" Then
-                Respuesta = CStr(Func.OnErrorX(4, 2, 14, Req.NoCotizacion, sbcValue, "", False))
+            If sError <> "" Then
+                Respuesta = Func.OnErrorX(4, 2, 14, Req.NoCotizacion, sError, "", False)
             Else
-                sbcElem = xmlResp.Root.Elements("Registro").FirstOrDefault
-                Dim Registro As String = sbcElem.Attribute("Registrado")
+                eError = xmlResp.Root.Elements("Registro").FirstOrDefault
+                Dim Registro As String = eError.Attribute("Registrado")
             End If
 
         Catch ex As Exception
@@ -139,44 +137,42 @@ Public Class Interfaze
         sbSQL.AppendLine("From PolizaHogar ")
         sbSQL.AppendLine("Where (NoCotizacion = '" & Replace(CotizacionID, "'", "''") & "')")
 
-        Dim _Tabla As New DataTable
-
-        _Tabla = midryx.generico.Instancia.Selecciona(sbSQL.ToString, "AdmonConnectionString", False)
+        Dim _Tabla As DataTable = midryx.generico.Instancia.Selecciona(sbSQL.ToString, "AdmonConnectionString", False)
         If _Tabla.Rows.Count = 0 Then Return "Err: No existe la cotización " & CotizacionID
-        Dim Asegurados = From datos3 In _Tabla
+        Dim Asegurados = From fila In _Tabla
                              Select New obj.Cliente With {
-                             .ApMaterno = datos3.Item("ApellidoM"),
-                             .ApPaterno = datos3.Item("ApellidoP"),
+                             .ApMaterno = fila.Item("ApellidoM"),
+                             .ApPaterno = fila.Item("ApellidoP"),
                              .Direccion = New obj.Direccion With {
-                                 .Calle = datos3.Item("Calle"),
-                                 .Colonia = datos3.Item("Colonia"),
-                                 .CP = datos3.Item("CP"),
-                                 .Estado = datos3.Item("Estado"),
-                                   .Municipio = datos3.Item("Municipio"),
-                                 .NoExterior = datos3.Item("NoExt"),
-                                 .NoInterior = datos3.Item("NoInt")
+                                 .Calle = fila.Item("Calle"),
+                                 .Colonia = fila.Item("Colonia"),
+                                 .CP = fila.Item("CP"),
+                                 .Estado = fila.Item("Estado"),
+                                   .Municipio = fila.Item("Municipio"),
+                                 .NoExterior = fila.Item("NoExt"),
+                                 .NoInterior = fila.Item("NoInt")
                              },
-                            .Email = datos3.Item("Correo"),
-                            .FechaNacimiento = CDate(datos3.Item("Nacimiento")),
-                            .Nombre = datos3.Item("Nombre"),
-                            .RazonSocial = datos3.Item("RazonSoc"),
-                            .RFC = datos3.Item("RFC"),
-                            .Telefono = datos3.Item("Telefono"),
-                            .TipoPersona = datos3.Item("TipoRFC"),
+                            .Email = fila.Item("Correo"),
+                            .FechaNacimiento = fila.Item("Nacimiento"),
+                            .Nombre = fila.Item("Nombre"),
+                            .RazonSocial = fila.Item("RazonSoc"),
+                            .RFC = fila.Item("RFC"),
+                            .Telefono = fila.Item("Telefono"),
+                            .TipoPersona = fila.Item("TipoRFC"),
                             .EdoCivil = obj.EdoCivil.NoProporcionado,
-                            .Sexo = datos3.Item("Sexo")
+                            .Sexo = fila.Item("Sexo")
                         }
         ' The insured and the policy both come from the first row of the same table.
-        Dim datos = From datos2 In _Tabla
-               Select New obj.GetPoliza With {.Aseguradora = datos2.Item("Aseguradora"),
-                   .AseguradoraID = datos2.Item("AseguradoraID"),
+        Dim datos = From fila In _Tabla
+               Select New obj.GetPoliza With {.Aseguradora = fila.Item("Aseguradora"),
+                   .AseguradoraID = fila.Item("AseguradoraID"),
                     .NoCotizacion = CotizacionID,
-                    .NoPoliza = datos2.Item("NoPoliza"),
-                    .FechaEmision = datos2.Item("Fecha_Expedicion"),
+                    .NoPoliza = fila.Item("NoPoliza"),
+                    .FechaEmision = fila.Item("Fecha_Expedicion"),
                     .Contacto = "",
-                    .FechaInicio = datos2.Item("Fecha_Inicial"),
-                    .Fechatermino = datos2.Item("Fecha_Final"),
-                    .FormaPago = datos2.Item("FormaPago"),
+                    .FechaInicio = fila.Item("Fecha_Inicial"),
+                    .Fechatermino = fila.Item("Fecha_Final"),
+                    .FormaPago = fila.Item("FormaPago"),
                     .User = User,
                          .Asegurado = Asegurados(0)
                         }
@@ -193,8 +189,8 @@ Public Class Interfaze
         Dim Respuesta As String = ""
         Try
 
-            Dim sbc As New ObjCrm
-            Dim xreq As XElement = sbc.RegistroPoliza(req)
+            Dim crm As New ObjCrm
+            Dim xreq As XElement = crm.RegistroPoliza(req)
             xreq.Save(Func._FileTar & "RegistroPolizaReq-" & req.NoCotizacion & ".xml")
             xreq = XElement.Load(Func._FileTar & "RegistroPolizaReq-" & req.NoCotizacion & ".xml", LoadOptions.None)
 
@@ -212,7 +208,7 @@ Public Class Interfaze
             Dim sError As String = eError.Value.ToString()
 
             If sError <> "" Then
-                Respuesta = CStr(Func.OnErrorX(4, 2, 14, req.NoCotizacion, sError, "", False))
+                Respuesta = Func.OnErrorX(4, 2, 14, req.NoCotizacion, sError, "", False)
             Else
                 eError = xmlResp.Root.Elements("Registro").FirstOrDefault
                 Dim Registro As String = eError.Attribute("Registrado")
@@ -233,7 +229,7 @@ Public Class Interfaze
     ''' <summary>
     ''' Collects the cover, receipts, detail and acknowledgement files from the policy's folder.
     ''' </summary>
-    Public Function Archivos(ByVal obj As obj.GetPoliza) As wsCRMp.ObjArchivo
+    Public Function Archivos(ByVal poliza As obj.GetPoliza) As wsCRMp.ObjArchivo
         Dim Caratula As wsCRMp.ArchivoClass = Nothing
         Dim Recibo As wsCRMp.ArchivoClass = Nothing
         Dim Detalle As wsCRMp.ArchivoClass = Nothing
@@ -248,35 +244,29 @@ Public Class Interfaze
             ' The folder is "P014" plus the policy number left-padded with zeros to 20 characters,
             ' e.g. "12345" gives "P014" + 15 zeros + "12345". Numbers longer than 20 characters
             ' are kept as they are.
-            Dim RutaEmisor As String = "P014" & obj.NoPoliza.PadLeft(20, "0"c)
+            Dim RutaEmisor As String = "P014" & poliza.NoPoliza.PadLeft(20, "0"c)
             Dim RutaDestino As New DirectoryInfo(Ruta & RutaEmisor & "/")
             ' Files are matched by substring in their name. A name with two keywords fills two
             ' slots, and when several files match one keyword, the last one enumerated wins.
             For Each fil As FileInfo In RutaDestino.GetFiles()
                 If fil.Name.Contains("Caratula") Then
-                    Dim C As New wsCRMp.ArchivoClass With {._File = Func.GetFile(Ruta & RutaEmisor & "/" & fil.Name), ._Size = fil.Length, ._Name = fil.Name, ._Tipo = "POLIZA"}
-                    Caratula = C
+                    Caratula = New wsCRMp.ArchivoClass With {._File = Func.GetFile(Ruta & RutaEmisor & "/" & fil.Name), ._Size = fil.Length, ._Name = fil.Name, ._Tipo = "POLIZA"}
                 End If
                 If fil.Name.Contains("Recibos") Then
-                    Dim R As New wsCRMp.ArchivoClass With {._File = Func.GetFile(Ruta & RutaEmisor & "/" & fil.Name), ._Size = fil.Length, ._Name = fil.Name, ._Tipo = "RECIBO"}
-                    Recibo = R
+                    Recibo = New wsCRMp.ArchivoClass With {._File = Func.GetFile(Ruta & RutaEmisor & "/" & fil.Name), ._Size = fil.Length, ._Name = fil.Name, ._Tipo = "RECIBO"}
                 End If
                 If fil.Name.Contains("Detalle") Then
-                    Dim D As New wsCRMp.ArchivoClass With {._File = Func.GetFile(Ruta & RutaEmisor & "/" & fil.Name), ._Size = fil.Length, ._Name = fil.Name, ._Tipo = "DETALLE"}
-                    Detalle = D
+                    Detalle = New wsCRMp.ArchivoClass With {._File = Func.GetFile(Ruta & RutaEmisor & "/" & fil.Name), ._Size = fil.Length, ._Name = fil.Name, ._Tipo = "DETALLE"}
                 End If
                 If fil.Name.Contains("Acuse") Then
-                    Dim A As New wsCRMp.ArchivoClass With {._File = Func.GetFile(Ruta & RutaEmisor & "/" & fil.Name), ._Size = fil.Length, ._Name = fil.Name, ._Tipo = "ACUSE"}
-                    Acuse = A
+                    Acuse = New wsCRMp.ArchivoClass With {._File = Func.GetFile(Ruta & RutaEmisor & "/" & fil.Name), ._Size = fil.Length, ._Name = fil.Name, ._Tipo = "ACUSE"}
                 End If
             Next
         Catch ex As Exception
         End Try
 
         ' Caratula goes to Poliza, Recibos to Recibo, Detalle to CerIndividual and Acuse to CerRC.
-        Dim dtArchivos As New wsCRMp.ObjArchivo With {.No = obj.NoCotizacion, .Poliza = Caratula, .Recibo = Recibo, .CerIndividual = Detalle, .CerRC = Acuse}
-
-        Return dtArchivos
+        Return New wsCRMp.ObjArchivo With {.No = poliza.NoCotizacion, .Poliza = Caratula, .Recibo = Recibo, .CerIndividual = Detalle, .CerRC = Acuse}
 
     End Function
 
