@@ -12,16 +12,16 @@ Public Class ObjCrm
     ''' Add.
     ''' </summary>
     Public Function RegistroCotizacion(ByVal Obj As obj.CotizacionReg) As XElement
-        Dim NuevoXmlVehiculo As XElement = <Cotizacion NoPoliza=<%= "" %> NoCotizacion=<%= Obj.NoCotizacion %>/>
+        Dim NuevoXmlCotizacion As XElement = <Cotizacion NoPoliza=<%= "" %> NoCotizacion=<%= Obj.NoCotizacion %>/>
 
 
-        With NuevoXmlVehiculo
+        With NuevoXmlCotizacion
             .Add(New XElement("Producto", "CASA HABITACION"),
                  New XElement("FechaInicial", Format(Obj.FechaInicio, "dd/MM/yyyy")),
                  Seguro(Obj.NoCotizacion),
                  Contacto(Obj),
                  Prima(Obj))
-            Return NuevoXmlVehiculo
+            Return NuevoXmlCotizacion
         End With
     End Function
 
@@ -29,9 +29,9 @@ Public Class ObjCrm
     ''' Uses the first matching PolizaHogar row, so a quote number with no row raises an error at
     ''' Rows(0).
     ''' </summary>
-    Public Function Seguro(NoCorizacion As String) As XElement
+    Public Function Seguro(NoCotizacion As String) As XElement
         ' Single quotes are doubled so the value stays inside the SQL string literal.
-        Dim cmd = "SELECT Producto FROM PolizaHogar WHERE NoCotizacion = '" & Replace(NoCorizacion, "'", "''") & "' "
+        Dim cmd = "SELECT Producto FROM PolizaHogar WHERE NoCotizacion = '" & Replace(NoCotizacion, "'", "''") & "' "
         Dim dt = midryx.generico.Instancia.Selecciona(cmd, "AdmonConnectionString", False)
         ' Reuses the Vehiculo layout. Only Descripcion carries data; every vehicle field is empty
         ' or zero.
@@ -51,19 +51,16 @@ Public Class ObjCrm
     End Function
 
     Public Function Contacto(ByVal Obj As obj.CotizacionReg) As XElement
-        Dim NuevoXmlContacto As XElement = <Contacto Nombre=<%= Obj.Contacto.Nombre %>
-                                               Correo=<%= Obj.Contacto.Correo %>
-                                               Telefono=<%= Obj.Contacto.Telefono %>
-                                               Sexo=<%= Obj.Contacto.Genero %>
-                                               Edad=<%= Obj.Contacto.Edad %>
-                                               CodPostal=<%= Obj.CodPostal %>/>
-
-        Return NuevoXmlContacto
+        Return <Contacto Nombre=<%= Obj.Contacto.Nombre %>
+                   Correo=<%= Obj.Contacto.Correo %>
+                   Telefono=<%= Obj.Contacto.Telefono %>
+                   Sexo=<%= Obj.Contacto.Genero %>
+                   Edad=<%= Obj.Contacto.Edad %>
+                   CodPostal=<%= Obj.CodPostal %>/>
     End Function
 
     Public Function Prima(ByVal obj As CotizacionReg) As XElement
-        Dim NuevoXmlPrima As XElement = <Primas Lanvora=<%= obj.Prima %>/>
-        Return NuevoXmlPrima
+        Return <Primas Lanvora=<%= obj.Prima %>/>
     End Function
 
 #End Region
@@ -97,12 +94,10 @@ Public Class ObjCrm
     End Function
 
     Public Function Aseguradora(ByVal Obj As obj.GetPoliza) As XElement
-        Dim xmlAseguradora As XElement = <Aseguradora Clave=<%= Obj.AseguradoraID %>
-                                             Nombre=<%= Obj.Aseguradora %>
-                                             NoAgente=<%= "" %>
-                                             SumaAsegurada=<%= "" %>/>
-
-        Return xmlAseguradora
+        Return <Aseguradora Clave=<%= Obj.AseguradoraID %>
+                   Nombre=<%= Obj.Aseguradora %>
+                   NoAgente=<%= "" %>
+                   SumaAsegurada=<%= "" %>/>
     End Function
 
     Public Function Asegurado(ByVal Obj As obj.GetPoliza) As XElement
@@ -198,15 +193,13 @@ Public Class ObjCrm
                 MesesServicio = 1
         End Select
 
-        Dim Xml As XElement
-        Dim NewXmlRecibo = New XElement(XName.Get("Recibos"), "")
-        Xml = NewXmlRecibo
+        Dim Xml As New XElement("Recibos", "")
 
-        Dim fxc As Date
-        Dim fxf As Date
+        Dim FechaExpedicion As Date
+        Dim FechaPago As Date
 
         ' CDate parses the text using the current culture's date format.
-        fxc = CDate(dt.Rows(0)("Fecha_Expedicion").ToString)
+        FechaExpedicion = CDate(dt.Rows(0)("Fecha_Expedicion").ToString)
 
         ' Receipt i falls due MesesServicio*(i-1) months after issue. For example, TRIMESTRAL
         ' issued in month M gives receipts in M, M+3, M+6 and M+9.
@@ -216,11 +209,11 @@ Public Class ObjCrm
             Xml.Add(New XElement("Recibo",
                                  New XAttribute("No", i),
                                  New XAttribute("Importe", dt.Rows(0)(If(i = 1, "PrimerPago", "SubPago")).ToString),
-                                 New XAttribute("FechaPago", Format(If(i = 1, fxc, fxf), "dd/MM/yyyy")),
+                                 New XAttribute("FechaPago", Format(If(i = 1, FechaExpedicion, FechaPago), "dd/MM/yyyy")),
                                  New XAttribute("Status", If(i = 1, 1, 0))))
-            ' Set after the Add so the next pass dates its receipt from this i. fxf is not read on
-            ' the first pass.
-            fxf = fxc.AddMonths(MesesServicio * i)
+            ' Set after the Add so the next pass dates its receipt from this i. FechaPago is not
+            ' read on the first pass.
+            FechaPago = FechaExpedicion.AddMonths(MesesServicio * i)
         Next
 
         Return Xml
