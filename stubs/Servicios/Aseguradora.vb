@@ -51,9 +51,9 @@ Public Module Aseguradora
     Private UltimaCotizacion As Integer = 70000
     Private UltimaPoliza As Integer = 5100000
 
-    ' Surcharge and number of payments by FormaPagoID: cash, half-yearly, quarterly, monthly.
+    ' Surcharge and number of payments by FormaPagoID.
     Private ReadOnly Recargos As New Dictionary(Of Integer, (Porcentaje As Decimal, Pagos As Integer)) From {
-        {1, (0D, 1)}, {2, (3D, 2)}, {4, (5D, 4)}, {6, (7D, 12)}}
+        {FormaPagoID.Contado, (0D, 1)}, {FormaPagoID.Semestral, (3D, 2)}, {FormaPagoID.Trimestral, (5D, 4)}, {FormaPagoID.Mensual, (7D, 12)}}
     Private Const Derecho As Decimal = 250D
     Private Const Impuesto As Decimal = 16D
 

@@ -19,9 +19,6 @@ Public Module Pagos
     Public Property Aprobar As Boolean
     Private UltimoFolio As Integer = 880000
 
-    ' Brands as the library's MetodoPagoID: Visa 2, MasterCard 3, Amex 4.
-    Private Const Visa As Integer = 2, MasterCard As Integer = 3, Amex As Integer = 4
-
     Public Function Atiende(op As XElement) As XElement
         SyncLock Bancos
             Select Case op.Name.LocalName
@@ -50,9 +47,9 @@ Public Module Pagos
     End Function
 
     Public Function MarcaDe(cuenta As String) As Integer
-        If cuenta Like "4*" AndAlso {13, 16, 19}.Contains(cuenta.Length) Then Return Visa
-        If cuenta.Length = 16 AndAlso (cuenta Like "5[1-5]*" OrElse (CInt(cuenta.Substring(0, 4)) >= 2221 AndAlso CInt(cuenta.Substring(0, 4)) <= 2720)) Then Return MasterCard
-        If cuenta.Length = 15 AndAlso (cuenta Like "34*" OrElse cuenta Like "37*") Then Return Amex
+        If cuenta Like "4*" AndAlso {13, 16, 19}.Contains(cuenta.Length) Then Return MetodoPagoID.Visa
+        If cuenta.Length = 16 AndAlso (cuenta Like "5[1-5]*" OrElse (CInt(cuenta.Substring(0, 4)) >= 2221 AndAlso CInt(cuenta.Substring(0, 4)) <= 2720)) Then Return MetodoPagoID.MasterCard
+        If cuenta.Length = 15 AndAlso (cuenta Like "34*" OrElse cuenta Like "37*") Then Return MetodoPagoID.Amex
         Return 0
     End Function
 
@@ -85,7 +82,7 @@ Public Module Pagos
         Dim anio = If(tarjeta._anioExpiracion < 100, 2000 + tarjeta._anioExpiracion, tarjeta._anioExpiracion)
         If New Date(anio, tarjeta._mesExpiracion, 1).AddMonths(1) <= Today Then Return "La tarjeta está vencida"
         Dim marca = MarcaDe(cuenta)
-        If If(tarjeta._CCS, "").Length <> If(marca = Amex, 4, 3) OrElse Not tarjeta._CCS.All(AddressOf Char.IsDigit) Then Return "El código de seguridad no es válido"
+        If If(tarjeta._CCS, "").Length <> If(marca = MetodoPagoID.Amex, 4, 3) OrElse Not tarjeta._CCS.All(AddressOf Char.IsDigit) Then Return "El código de seguridad no es válido"
         If marca <> tarjeta._conductoPago Then Return "La marca de la tarjeta no corresponde al conducto de pago"
         Return ""
     End Function
