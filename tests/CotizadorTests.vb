@@ -12,7 +12,7 @@ Public Class CotizadorTests
         Assert.Equal(producto.Cotizacion, CStr(fila("PrePoliza")))
         Assert.Equal(producto.Primas(0).primaTotal, CDec(fila("TotalPagar")))
         Assert.Equal("44100", CStr(fila("CP")))
-        Assert.Equal(4, CInt(fila("FormaPagoID")))
+        Assert.Equal(CInt(FormaPagoID.Trimestral), CInt(fila("FormaPagoID")))
         Assert.Equal(Today.AddYears(1), CDate(fila("Fecha_Final")))
         Assert.NotEqual(llave, Cotizador.Instancia.RegistraCotizacion("agente1", producto, resp))
     End Sub
@@ -29,7 +29,7 @@ Public Class CotizadorTests
         Assert.Equal("JUAN", CStr(fila("Nombre")))
         Assert.Equal("INSURGENTES", CStr(fila("Calle")))
         Assert.Equal(New Date(1980, 1, 1), CDate(fila("Nacimiento")))
-        Assert.Equal(1, CInt(fila("EdoCivil")))
+        Assert.Equal(CInt(EdoCivil.Casado), CInt(fila("EdoCivil")))
     End Sub
 
     <Fact>

@@ -1,5 +1,3 @@
-Imports System.Xml.Linq
-
 Public Class ObjCrmTests
 
     <Theory>
